@@ -20,7 +20,7 @@ Public Class ArtikelForm
 
         ' The list holds entities tracked by this context, so grid edits are what SaveChanges
         ' writes back.
-        Dim lst As List(Of Artikel) = (From a In context.Artikeln Select a).ToList()
+        Dim lst As List(Of Artikel) = (From a In context.Artikeln.Include(Function(a) a.Kategorie) Select a).ToList()
         ArtikelBindingSource.DataSource = lst
     End Sub
 
