@@ -25,6 +25,6 @@ End Class
 
 Public Module VorgangRepository
     Public Function LadeVorgang(context As IntraSellContext, typ As String, nummer As Integer) As Vorgang
-        Return context.Vorgaenge.Include(Function(v) v.Positionen).Single(Function(v) v.Typ = typ AndAlso v.Nummer = nummer)
+        Return context.Vorgaenge.Include(Function(v) v.Positionen).Single(Function(v) v.Typ.Equals(typ) AndAlso v.Nummer = nummer)
     End Function
 End Module

@@ -134,8 +134,7 @@ Partial Class VorgangForm
         '
         'PositionenBindingSource
         '
-        Me.PositionenBindingSource.DataMember = "Positionen"
-        Me.PositionenBindingSource.DataSource = Me.VorgangBindingSource
+        Me.PositionenBindingSource.DataSource = GetType(IntraSell_EF.VorgangArtikel)
         '
         'ButtonLade
         '
