@@ -22,11 +22,14 @@ Public Class VorgangTests
         End Using
     End Function
 
+    ''' <summary>Opens the Vorgang list from FormEF's menu and double-clicks the Vorgang's row.</summary>
     Private Shared Function ZeigeVorgang(vorgang As Vorgang) As VorgangForm
-        Dim form As New VorgangForm()
-        form.Show()
-        form.LadeVorgang(vorgang)
-        Return form
+        StartFormEF().VorganglisteToolStripMenuItem.PerformClick()
+        Dim liste = Opened(Of VorganglisteForm)()
+        Dim zeile = liste.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) vorgang.Nummer.Equals(r.Cells(liste.NummerDataGridViewTextBoxColumn.Index).Value))
+        liste.DataGridView1.CurrentCell = zeile.Cells(0)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(liste.DataGridView1, {New DataGridViewCellEventArgs(0, zeile.Index)})
+        Return Opened(Of VorgangForm)()
     End Function
 
     <Fact>
@@ -34,16 +37,12 @@ Public Class VorgangTests
         SchreibeVorgang()
         Dim vorgang = SchreibeVorgang()
 
-        StartFormEF().VorganglisteToolStripMenuItem.PerformClick()
-        Dim liste = Opened(Of VorganglisteForm)()
-        Using context = NewContext()
-            Assert.Equal(context.Vorgaenge.Count(), liste.DataGridView1.Rows.Count)
-        End Using
-        Dim zeile = liste.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) vorgang.Nummer.Equals(r.Cells(liste.NummerDataGridViewTextBoxColumn.Index).Value))
-        liste.DataGridView1.CurrentCell = zeile.Cells(0)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(liste.DataGridView1, {New DataGridViewCellEventArgs(0, zeile.Index)})
+        Dim form = ZeigeVorgang(vorgang)
 
-        Assert.Equal(vorgang.Nummer.ToString(), Opened(Of VorgangForm)().TextBoxNummer.Text)
+        Using context = NewContext()
+            Assert.Equal(context.Vorgaenge.Count(), Opened(Of VorganglisteForm)().DataGridView1.Rows.Count)
+        End Using
+        Assert.Equal(vorgang.Nummer.ToString(), form.TextBoxNummer.Text)
     End Sub
 
     <Fact>
