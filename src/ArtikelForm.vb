@@ -13,6 +13,10 @@ Public Class ArtikelForm
         End Try
     End Sub
 
+    Private Sub ArtikelForm_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        context.Dispose()
+    End Sub
+
 
     Sub LoadData()
         ' Creates the database and its tables only when the database does not exist yet.

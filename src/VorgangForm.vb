@@ -8,6 +8,10 @@ Public Class VorgangForm
 
     End Sub
 
+    Private Sub VorgangForm_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        context.Dispose()
+    End Sub
+
     Friend Sub LadeVorgang(selVorgang As Vorgang)
         Try
             ' Reload through this form's context, so ButtonSave's SaveChanges writes the loaded
@@ -15,7 +19,9 @@ Public Class VorgangForm
             aktuellerVorgang = VorgangRepository.LadeVorgang(context, selVorgang.Typ, selVorgang.Nummer)
             DataBind()
         Catch ex As Exception
-
+            ' Closed, so that no button acts on an empty or stale Vorgang.
+            MessageBox.Show("Ein Fehler ist passiert: " + ex.Message + vbCrLf + ex.StackTrace, "Fehler")
+            Close()
         End Try
 
     End Sub
@@ -39,8 +45,8 @@ Public Class VorgangForm
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim intArt As New VorgangArtikel
-        ' Next position Id is the count plus one, so three existing lines give Id 4.
-        intArt.Id = aktuellerVorgang.Positionen.Count + 1
+        ' Next position Id is the highest Id plus one, so lines 1, 2 and 4 give Id 5.
+        intArt.Id = aktuellerVorgang.Positionen.Select(Function(p) p.Id).DefaultIfEmpty().Max() + 1
         intArt.Typ = aktuellerVorgang.Typ
         intArt.Nummer = aktuellerVorgang.Nummer
         intArt.ArtNr = 1

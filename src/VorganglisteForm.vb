@@ -13,6 +13,10 @@ Public Class VorganglisteForm
         End Try
     End Sub
 
+    Private Sub VorganglisteForm_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        context.Dispose()
+    End Sub
+
     Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         Try
             'Anzeige des gewählten Vorgangs

@@ -62,16 +62,46 @@ Public Class VorgangTests
     <Fact>
     Public Sub ArtikelEinfuegenSpeichertNeuePosition()
         Dim vorgang = SchreibeVorgang()
+        Using context = NewContext()
+            ' Positions 1 and 3, as after deleting position 2: the new one must not take Id 3.
+            context.Add(New VorgangArtikel With {.Typ = vorgang.Typ, .Nummer = vorgang.Nummer, .Id = 3, .ArtNr = 1})
+            context.SaveChanges()
+        End Using
         Dim form = ZeigeVorgang(vorgang)
 
         form.Button1.PerformClick()
-        Assert.Equal("BLA", form.dgvArtikeln.Rows(1).Cells(form.Bezeichnung.Index).Value)
+        Assert.Equal("BLA", form.dgvArtikeln.Rows(2).Cells(form.Bezeichnung.Index).Value)
         form.ButtonSave.PerformClick()
 
-        Dim neu = LadeAusDatenbank(vorgang).Positionen.Single(Function(p) p.Id = 2)
+        Dim neu = LadeAusDatenbank(vorgang).Positionen.Single(Function(p) p.Id = 4)
         Assert.Equal("BLA", neu.Bezeichnung)
         Assert.Equal(123D, neu.Preis_Brutto)
         Assert.Equal(1, neu.ArtNr)
+    End Sub
+
+    <Fact>
+    Public Sub VorgangOhneDatensatzMeldetFehlerUndSchliesst()
+        Dim vorgang = SchreibeVorgang()
+        Dim form = ZeigeVorgang(vorgang)
+        Using context = NewContext()
+            context.Remove(context.Vorgaenge.Find(vorgang.Typ, vorgang.Nummer))
+            context.SaveChanges()
+        End Using
+
+        ' The error box waits for a click: the timer closes it.
+        Dim gemeldet = False
+        Using timer As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler timer.Tick, Sub()
+                                       Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Fehler")
+                                       If box Is Nothing Then Return
+                                       gemeldet = True
+                                       box.Close()
+                                   End Sub
+            form.LadeVorgang(vorgang)
+        End Using
+
+        Assert.True(gemeldet)
+        Assert.True(form.IsDisposed)
     End Sub
 
     <Fact>
