@@ -44,15 +44,15 @@ Public Class VorgangForm
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim intArt As New VorgangArtikel
+        Dim neuerArtikel As New VorgangArtikel
         ' Next position Id is the highest Id plus one, so lines 1, 2 and 4 give Id 5.
-        intArt.Id = aktuellerVorgang.Positionen.Select(Function(p) p.Id).DefaultIfEmpty().Max() + 1
-        intArt.Typ = aktuellerVorgang.Typ
-        intArt.Nummer = aktuellerVorgang.Nummer
-        intArt.ArtNr = 1
-        intArt.Bezeichnung = "BLA"
-        intArt.Preis_Brutto = 123
-        ArtikelnBindingSource.Add(intArt)
+        neuerArtikel.Id = aktuellerVorgang.Positionen.Select(Function(p) p.Id).DefaultIfEmpty().Max() + 1
+        neuerArtikel.Typ = aktuellerVorgang.Typ
+        neuerArtikel.Nummer = aktuellerVorgang.Nummer
+        neuerArtikel.ArtNr = 1
+        neuerArtikel.Bezeichnung = "BLA"
+        neuerArtikel.Preis_Brutto = 123
+        ArtikelnBindingSource.Add(neuerArtikel)
 
     End Sub
 End Class
