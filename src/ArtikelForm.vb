@@ -24,8 +24,7 @@ Public Class ArtikelForm
 
         ' The list holds entities tracked by this context, so grid edits are what SaveChanges
         ' writes back.
-        Dim lst As List(Of Artikel) = (From a In context.Artikeln.Include(Function(a) a.Kategorie) Select a).ToList()
-        ArtikelBindingSource.DataSource = lst
+        ArtikelBindingSource.DataSource = (From a In context.Artikeln.Include(Function(a) a.Kategorie) Select a).ToList()
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
